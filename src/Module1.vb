@@ -26,6 +26,7 @@ Module Module1
                     System.Threading.Thread.Sleep(200)
                 End While
             End If
+            Connection.Close()
         End If
 
     End Sub

@@ -11,5 +11,9 @@ Namespace ADODB
                 Throw New System.Runtime.InteropServices.COMException("Cannot connect to the server at " + Location)
             End If
         End Sub
+
+        Public Sub Close()
+            Location = Nothing
+        End Sub
     End Class
 End Namespace
